@@ -66,6 +66,10 @@ Public Class Form1
         Form2.ShowDialog()
     End Sub
 
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        MsgBox(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CombinePath(My.Application.Info.DirectoryPath, "README.md")))
+    End Sub
+
     Private Sub B1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1.Click, B3.Click, B2.Click
         L1.Items.Add(sender.text)
     End Sub

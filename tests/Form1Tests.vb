@@ -112,4 +112,14 @@ Public Class Form1Tests
         f.Button5.PerformClick()
         Assert.Equal("情報-待つ500-ビープ", Items())
     End Sub
+
+    <Fact> Public Sub ReadmeButtonShowsTheReadme()
+        Dim shown As Object = Nothing
+        OnModal(Sub(d)
+                    shown = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                    d.Close()
+                End Sub)
+        f.Button9.PerformClick()
+        Assert.Equal(IO.File.ReadAllText("../../../../README.md"), shown)
+    End Sub
 End Class
