@@ -87,6 +87,7 @@ Public Class Form1
             ' split into several items on load.
             Dim strdata As String = String.Join("-", keepstring)
             My.Computer.FileSystem.WriteAllText(Save.FileName, strdata, False, System.Text.Encoding.Default)
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical)
         End If
 
     End Sub

@@ -111,6 +111,17 @@ Public Class Form1Tests
         OnModal(Sub(d) d.AcceptButton.PerformClick())
         f.Button5.PerformClick()
         Assert.Equal("情報-待つ500-ビープ", Items())
+        Dim told = False
+        f.Save.FileName = "/proc/list.winsf" ' no one may write there
+        OnModal(Sub(d)
+                    OnModal(Sub(m)
+                                told = True
+                                m.Close()
+                            End Sub)
+                    d.AcceptButton.PerformClick()
+                End Sub)
+        f.Button6.PerformClick()
+        Assert.True(told, "a failed save must be told")
     End Sub
 
     <Fact> Public Sub ReadmeButtonShowsTheReadme()
